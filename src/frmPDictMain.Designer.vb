@@ -219,7 +219,7 @@ Partial Class frmPDictMain
         '
         'PictureBox3
         '
-        Me.PictureBox3.Image = My.Resources.Resources.bls_mascot
+        Me.PictureBox3.Image = My.Resources.Resources.ixteren_mascot
         Me.PictureBox3.Location = New System.Drawing.Point(493, 203)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(110, 95)

@@ -12,7 +12,7 @@ Module mPublichVars
     Public userClass As String
     Public userID As Integer
     Public userType As String
-    Public userName As String
+    Public userName As String = My.Settings.userName
 
     Public wordApproved As Boolean = False
 End Module

@@ -17,6 +17,7 @@ Public Class KidsOpsService
     Public Sub New(prefix As String, uploadFolder As String)
         listener.Prefixes.Add(prefix)
         Me.uploadFolder = uploadFolder
+        Directory.CreateDirectory(uploadFolder)
     End Sub
 
     Public Sub Start()

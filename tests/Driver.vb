@@ -32,6 +32,7 @@ Friend Module Driver
         Dim messages As New List(Of String)
         Dim pending As New Queue(Of Action(Of Form))(answers)
         Dim answered As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
@@ -39,17 +40,21 @@ Friend Module Driver
                         If dialog.Modal AndAlso dialog.Visible AndAlso answered.Add(dialog) Then
                             Dim text As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                             If text IsNot Nothing Then messages.Add(CStr(text.GetValue(dialog)))
-                            If pending.Count = 0 Then
+                            ' An exception thrown here would end in Windows Forms' own error dialog.
+                            Try
+                                If pending.Count = 0 Then Throw New Xunit.Sdk.XunitException("Unexpected dialog " & dialog.Text)
+                                pending.Dequeue()(dialog)
+                            Catch ex As Exception
+                                failure = ex
                                 dialog.DialogResult = DialogResult.Cancel
-                                Throw New Xunit.Sdk.XunitException("Unexpected dialog " & dialog.Text)
-                            End If
-                            pending.Dequeue()(dialog)
+                            End Try
                         End If
                     Next
                 End Sub
             timer.Start()
             item.PerformClick()
         End Using
+        If failure IsNot Nothing Then Throw failure
         Assert.Empty(pending)
         Return messages
     End Function

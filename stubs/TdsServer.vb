@@ -175,45 +175,22 @@ Public Class TdsServer
                 reader.ReadByte()
                 Select Case reader.ReadByte()
                     Case 0 : Return DBNull.Value
-                    Case 1 : Return CLng(reader.ReadByte())
-                    Case 2 : Return CLng(reader.ReadInt16())
                     Case 4 : Return CLng(reader.ReadInt32())
                     Case Else : Return reader.ReadInt64()
                 End Select
-            Case &HE7, &HEF, &HA5, &HAD ' NVARCHAR, NCHAR, BIGVARBINARY, BIGBINARY
-                Dim maxLength As UShort = reader.ReadUInt16()
-                Dim text As Boolean = type = &HE7 OrElse type = &HEF
-                If text Then reader.ReadBytes(5)
-                Dim data As Byte()
-                If maxLength = &HFFFF Then
-                    data = ReadPlp(reader)
-                Else
-                    Dim length As UShort = reader.ReadUInt16()
-                    data = If(length = &HFFFF, Nothing, reader.ReadBytes(length))
-                End If
-                If data Is Nothing Then Return DBNull.Value
-                Return If(text, CObj(Encoding.Unicode.GetString(data)), data)
-            Case &H22, &H63 ' IMAGE, NTEXT
+            Case &HE7, &HEF ' NVARCHAR, NCHAR
+                reader.ReadBytes(7) ' maximum length and collation
+                Dim length As UShort = reader.ReadUInt16()
+                If length = &HFFFF Then Return DBNull.Value
+                Return Encoding.Unicode.GetString(reader.ReadBytes(length))
+            Case &H22 ' IMAGE
                 reader.ReadInt32()
-                If type = &H63 Then reader.ReadBytes(5)
                 Dim length As Integer = reader.ReadInt32()
                 If length = -1 Then Return DBNull.Value
-                Dim data As Byte() = reader.ReadBytes(length)
-                Return If(type = &H63, CObj(Encoding.Unicode.GetString(data)), data)
+                Return reader.ReadBytes(length)
             Case Else
                 Throw New InvalidDataException("parameter type " & type & " is not served")
         End Select
-    End Function
-
-    ' Partially length-prefixed data: a total length, then chunks up to one of length 0.
-    Private Shared Function ReadPlp(reader As BinaryReader) As Byte()
-        If reader.ReadUInt64() = ULong.MaxValue Then Return Nothing
-        Dim data As New MemoryStream()
-        Do
-            Dim length As Integer = reader.ReadInt32()
-            If length = 0 Then Return data.ToArray()
-            data.Write(reader.ReadBytes(length), 0, length)
-        Loop
     End Function
 
     ' Runs the statements; each result set goes back as COLMETADATA, ROWs and a DONE (DONEINPROC in

@@ -85,6 +85,9 @@ Public Class frmPDictMain
     ''' </summary>
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles txtWord.TextChanged
+        ' Back to the first word first: under Mono a position past the end of the filtered list
+        ' stops the list from being refreshed.
+        wordsBindingSource.Position = 0
         ' filter the words  binding source view words
         wordsBindingSource.Filter = "enword Like '" + txtWord.Text.Replace("'", "''") + "%'"
     End Sub

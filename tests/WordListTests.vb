@@ -56,4 +56,14 @@ Public Class WordListTests
             Assert.Empty(Listed(main))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AFilterThatHidesTheSelectedWordListsAndShowsTheOthers()
+        Using main As frmPDictMain = OpenMain()
+            SelectWord(main, cat)
+            main.txtWord.Text = apple
+            Assert.Equal({apple}, Listed(main))
+            SelectWord(main, apple)
+        End Using
+    End Sub
 End Class

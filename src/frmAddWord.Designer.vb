@@ -85,6 +85,7 @@ Partial Class frmAddWord
         'btnOK
         '
         Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnOK.Enabled = False
         Me.btnOK.Location = New System.Drawing.Point(124, 240)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(75, 23)

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class frmAddWord
     ''' <summary>
-    ''' The chosen photo file's bytes, Nothing until a photo is chosen.
+    ''' The chosen photo file's bytes, Nothing until a photo is chosen; OK is available from then on.
     ''' </summary>
     Public ItemImage As Byte()
 
@@ -11,6 +11,7 @@ Public Class frmAddWord
         If ofdPhoto.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ItemImage = IO.File.ReadAllBytes(ofdPhoto.FileName)
             pbPhoto.Image = Image.FromStream(New IO.MemoryStream(ItemImage))
+            btnOK.Enabled = True
         End If
     End Sub
 End Class

@@ -146,14 +146,18 @@ Public Class frmPDictMain
 
             ' UpdateUploaded runs only if wordUpload returns without an exception, so a failed
             ' upload leaves the row unmarked and it can be sent again.
+            ' The client is closed after the upload, or aborted if anything failed, so no channel is left open.
+            Dim myService As kidsOpsSoapClient = Nothing
             Try
-                Dim myService As New kidsOpsSoapClient()
+                myService = New kidsOpsSoapClient()
 
                 myService.wordUpload(enWord, defWord, wordImage, userName)
+                myService.Close()
 
                 WordsTableAdapter.UpdateUploaded(rowId)
 
             Catch ex As Exception
+                If myService IsNot Nothing Then myService.Abort()
                 MsgBox("Failed to Upload" + Chr(13) + ex.Message)
             End Try
 

@@ -54,7 +54,7 @@ Public Class frmPDictMain
             Exit Sub
         End If
         ' get the wordid
-        wordID = WordsTableAdapter.WordIdByEnWord(Label1.Text)
+        wordId = WordsTableAdapter.WordIdByEnWord(Label1.Text)
         ' show the message box
         ' set the message
         msg = "Are you sure you want to delete the word '" + Trim(Label1.Text) + "'?"

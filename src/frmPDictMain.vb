@@ -83,7 +83,7 @@ Public Class frmPDictMain
     ''' The filter is a prefix match: typing "ca" keeps only words starting with "ca". Single quotes
     ''' are doubled so a typed apostrophe cannot end the quoted filter string.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, _
+    Private Sub txtWord_TextChanged(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles txtWord.TextChanged
         ' Back to the first word first: under Mono a position past the end of the filtered list
         ' stops the list from being refreshed.

@@ -158,7 +158,7 @@ Public Class frmPDictMain
 
             Catch ex As Exception
                 If myService IsNot Nothing Then myService.Abort()
-                MsgBox("Failed to Upload" + Chr(13) + ex.Message)
+                MsgBox("Failed to Upload" + vbCr + ex.Message)
             End Try
 
         End If
